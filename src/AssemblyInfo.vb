@@ -15,6 +15,7 @@ Imports System.Runtime.InteropServices
 <Assembly: AssemblyTrademark("")> 
 
 <Assembly: ComVisible(False)> 
+<Assembly: Runtime.CompilerServices.InternalsVisibleTo("tests")>
 
 'The following GUID is for the ID of the typelib if this project is exposed to COM
 <Assembly: Guid("0a37b668-5399-4d2a-a725-a9d8f3f65746")> 

@@ -14,4 +14,13 @@
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    Private Sub InitializeComponent()
+        Me.Text = "数据备份" : Me.ClientSize = New Size(460, 190)
+        Me.Panel1 = Docked(Of Panel)(Me, DockStyle.Fill) : Me.GroupBox1 = Put(Of GroupBox)(Panel1, "备份", 10, 10, 440, 130)
+        Me.Label1 = Put(Of Label)(GroupBox1, "备份到", 10, 30, 60) : Me.tbPath = Put(Of TextBox)(GroupBox1, "", 75, 27, 270)
+        Me.btnOpen = Put(Of Button)(GroupBox1, "浏览", 355, 25, 70)
+        Me.Label2 = Put(Of Label)(GroupBox1, "备份文件以日期命名，保存在所选文件夹中。", 10, 70, 400)
+        Me.btnBakup = Put(Of Button)(Panel1, "备份", 260, 150, 80) : Me.btnClose = Put(Of Button)(Panel1, "关闭", 360, 150, 80)
+        Me.FolderBrowserDialog1 = New FolderBrowserDialog
+    End Sub
 End Class

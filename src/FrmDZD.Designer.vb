@@ -24,4 +24,7 @@ Partial Class FrmDZD
     Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
 
+    Private Sub InitializeComponent()
+        StatLayout(Me, "对账单", Tools, tsbFind, ToolStripSeparator6, tsbPrint, tsbExcel, ToolStripSeparator9, tsbExit, dgvInfo, SaveFileDialog1)
+    End Sub
 End Class

@@ -13,4 +13,8 @@ Partial Class FrmKHSH
     Friend WithEvents tsbFind As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+
+    Private Sub InitializeComponent()
+        StatLayout(Me, "客户统计", Tools, tsbFind, ToolStripSeparator6, tsbPrint, tsbExcel, ToolStripSeparator9, tsbExit, dgvInfo, SaveFileDialog1)
+    End Sub
 End Class

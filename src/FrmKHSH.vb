@@ -35,7 +35,15 @@ Public Class FrmKHSH
     End Sub
 
 
-    Private Sub tsbPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrint.Click
+        PrintGrid(dgvInfo.DataSource, Text)
+    End Sub
 
+    Private Sub FrmKHSH_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowStat(Me, dgvInfo, "d.客户名称, d.客户编号, COUNT(DISTINCT d.单号) 单数, SUM(m.数量) 数量, SUM(m.金额) 金额", " GROUP BY d.客户编号, d.客户名称 ORDER BY d.客户编号", dgvInfo.DataSource IsNot Nothing)
+    End Sub
+
+    Private Sub tsbExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExcel.Click
+        ExportGrid(dgvInfo, SaveFileDialog1)
     End Sub
 End Class

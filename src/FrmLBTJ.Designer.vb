@@ -13,4 +13,8 @@ Partial Class FrmLBTJ
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Tools As System.Windows.Forms.ToolStrip
     Friend WithEvents tsbPrint As System.Windows.Forms.ToolStripButton
+
+    Private Sub InitializeComponent()
+        StatLayout(Me, "类别统计", Tools, tsbFind, ToolStripSeparator6, tsbPrint, tsbExcel, ToolStripSeparator9, tsbExit, dgvInfo, SaveFileDialog1)
+    End Sub
 End Class

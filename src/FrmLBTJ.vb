@@ -23,7 +23,15 @@ Public Class FrmLBTJ
     End Sub
 
 
-    Private Sub tsbPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrint.Click
+        PrintGrid(dgvInfo.DataSource, Text)
+    End Sub
 
+    Private Sub FrmLBTJ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowStat(Me, dgvInfo, "IFNULL(p.类别, '') 类别, SUM(m.数量) 数量, SUM(m.金额) 金额", " GROUP BY p.类别 ORDER BY p.类别", dgvInfo.DataSource IsNot Nothing)
+    End Sub
+
+    Private Sub tsbExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExcel.Click
+        ExportGrid(dgvInfo, SaveFileDialog1)
     End Sub
 End Class

@@ -14,4 +14,8 @@ Partial Class FrmMLTJ
     Friend WithEvents tsbFind As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Tools As System.Windows.Forms.ToolStrip
+
+    Private Sub InitializeComponent()
+        StatLayout(Me, "明细统计", Tools, tsbFind, ToolStripSeparator6, tsbPrint, tsbExcel, ToolStripSeparator9, tsbExit, dgvInfo, SaveFileDialog1)
+    End Sub
 End Class

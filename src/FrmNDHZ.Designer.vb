@@ -17,4 +17,9 @@ Partial Class FrmNDHZ
     Friend WithEvents tsbLB As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
 
+    Private Sub InitializeComponent()
+        StatLayout(Me, "年度汇总", Tools, tsbFind, ToolStripSeparator6, tsbPrint, tsbExcel, ToolStripSeparator9, tsbExit, dgvInfo, SaveFileDialog1)
+        Me.ToolStripLabel1 = Item(Of ToolStripLabel)(Tools, "汇总方式") : Me.tsbLB = Item(Of ToolStripComboBox)(Tools)
+        tsbLB.DropDownStyle = ComboBoxStyle.DropDownList : tsbLB.Items.AddRange({"客户", "产品", "业务员"})
+    End Sub
 End Class

@@ -16,4 +16,8 @@ Partial Class FrmPrint241_3
 
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
 
+    Private Sub InitializeComponent()
+        Me.Text = "打印送货单" : Me.Size = New Size(760, 520)
+        Me.ReportViewer1 = Docked(Of Microsoft.Reporting.WinForms.ReportViewer)(Me, DockStyle.Fill)
+    End Sub
 End Class

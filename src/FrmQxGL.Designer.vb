@@ -26,4 +26,16 @@ Partial Class FrmQXGL
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+
+    Private Sub InitializeComponent()
+        Me.Text = "权限管理" : Me.Size = New Size(560, 420)
+        Me.lblTitle = Docked(Of Label)(Me, DockStyle.Top, "选择用户，勾选其可使用的模块（勾选即保存）")
+        Me.StatusStrip1 = Docked(Of StatusStrip)(Me, DockStyle.Bottom) : Me.Panel1 = Docked(Of Panel)(Me, DockStyle.Bottom, "", 40)
+        Me.btnAll = Put(Of Button)(Panel1, "全选", 200, 8, 80) : Me.btnClear = Put(Of Button)(Panel1, "全清", 290, 8, 80)
+        Me.btnClose = Put(Of Button)(Panel1, "关闭", 380, 8, 80)
+        Me.GroupBox1 = Docked(Of GroupBox)(Me, DockStyle.Left, "用户") : GroupBox1.Width = 300 : Me.dgvInfo = Grid(GroupBox1)
+        Me.Splitter1 = Docked(Of Splitter)(Me, DockStyle.Left) : Me.Panel2 = Docked(Of Panel)(Me, DockStyle.Fill)
+        Me.GroupBox2 = Docked(Of GroupBox)(Panel2, DockStyle.Fill, "模块") : Me.clbList = Docked(Of CheckedListBox)(GroupBox2, DockStyle.Fill)
+        clbList.CheckOnClick = True
+    End Sub
 End Class

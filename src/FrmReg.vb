@@ -9,5 +9,22 @@ Public Class FrmReg
         Application.Exit()
     End Sub
 
+    Private Sub FrmReg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        db = New Database
+        txtDWMC.Text = CStr(db.GetValue("SELECT 全称 FROM 公司信息") & "")
+        Dim hash = Security.Cryptography.MD5.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(Environment.MachineName))
+        txtXLH.Text = BitConverter.ToString(hash, 0, 8).Replace("-", "")
+    End Sub
 
+    Private Sub btnReg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReg.Click
+        If RegCheck.Verify(txtXLH.Text, txtReg.Text) Then
+            MsgBox("注册成功", MsgBoxStyle.Information)
+        Else
+            MsgBox("注册码无效，注册失败", MsgBoxStyle.Exclamation)
+        End If
+    End Sub
+
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+        Close()
+    End Sub
 End Class

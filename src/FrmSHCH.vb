@@ -19,7 +19,19 @@ Public Class FrmSHCH
     End Sub
 
 
-    Private Sub dgvInfo_DataError(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dgvInfo_DataError(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvInfo.DataError
 
+    End Sub
+
+    Private Sub FrmSHCH_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowStat(Me, dgvInfo, "IFNULL(d.送货车号, '') 送货车号, COUNT(DISTINCT d.单号) 单数, SUM(m.数量) 数量, SUM(m.金额) 金额", " GROUP BY d.送货车号", dgvInfo.DataSource IsNot Nothing)
+    End Sub
+
+    Private Sub tsbPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrint.Click
+        PrintGrid(dgvInfo.DataSource, Text)
+    End Sub
+
+    Private Sub tsbExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExcel.Click
+        ExportGrid(dgvInfo, SaveFileDialog1)
     End Sub
 End Class

@@ -47,4 +47,33 @@ Partial Class FrmSHCX
     Friend WithEvents 全清ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 关闭ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    Private Sub InitializeComponent()
+        Me.Text = "送货单查询" : Me.Size = New Size(900, 560)
+        Me.ToolStrip1 = Docked(Of ToolStrip)(Me, DockStyle.Top)
+        Me.tsbFind = Item(Of ToolStripButton)(ToolStrip1, "查询") : Me.ToolStripSeparator2 = Item(Of ToolStripSeparator)(ToolStrip1)
+        Me.tsbQH = Item(Of ToolStripButton)(ToolStrip1, "签回") : Me.tsbZF = Item(Of ToolStripButton)(ToolStrip1, "作废")
+        Me.tsbGZ = Item(Of ToolStripButton)(ToolStrip1, "过账") : Me.tsbDel = Item(Of ToolStripButton)(ToolStrip1, "删除")
+        Me.ToolStripSeparator3 = Item(Of ToolStripSeparator)(ToolStrip1) : Me.tsbPrint = Item(Of ToolStripButton)(ToolStrip1, "打印")
+        Me.tsbOut = Item(Of ToolStripButton)(ToolStrip1, "导出") : Me.ToolStripSeparator1 = Item(Of ToolStripSeparator)(ToolStrip1)
+        Me.tsbClose = Item(Of ToolStripButton)(ToolStrip1, "关闭")
+        Me.GroupBox1 = Docked(Of GroupBox)(Me, DockStyle.Top, "查询条件") : GroupBox1.Height = 55
+        Me.rdbDate = Put(Of RadioButton)(GroupBox1, "按日期", 10, 20, 70) : Me.dtpBegin = Put(Of DateTimePicker)(GroupBox1, "", 85, 20, 110)
+        Me.lblD = Put(Of Label)(GroupBox1, "至", 200, 23, 20) : Me.dtpEnd = Put(Of DateTimePicker)(GroupBox1, "", 225, 20, 110)
+        Me.rdbID = Put(Of RadioButton)(GroupBox1, "按单号", 350, 20, 70) : Me.txtLSH = Put(Of TextBox)(GroupBox1, "", 425, 20, 130)
+        dtpBegin.Format = DateTimePickerFormat.Short : dtpEnd.Format = DateTimePickerFormat.Short
+        Me.cboQH = Put(Of ComboBox)(GroupBox1, "是", 580, 20, 60) : Me.cboZF = Put(Of ComboBox)(GroupBox1, "是", 650, 20, 60)
+        Me.cboGZ = Put(Of ComboBox)(GroupBox1, "是", 720, 20, 60)
+        For Each c In {cboQH, cboZF, cboGZ}
+            c.Items.AddRange({"是", "否"})
+        Next
+        Me.StatusStrip1 = Docked(Of StatusStrip)(Me, DockStyle.Bottom)
+        Me.dgvMX = Grid(Me, DockStyle.Bottom) : dgvMX.Height = 160
+        Me.dgvInfo = Grid(Me) : dgvInfo.ReadOnly = False
+        Me.标识 = New DataGridViewCheckBoxColumn With {.HeaderText = "标识", .Width = 40} : dgvInfo.Columns.Add(标识)
+        Me.ContextMenuStrip1 = New ContextMenuStrip : dgvInfo.ContextMenuStrip = ContextMenuStrip1
+        Me.全选ToolStripMenuItem = Item(Of ToolStripMenuItem)(ContextMenuStrip1, "全选") : Me.全清ToolStripMenuItem = Item(Of ToolStripMenuItem)(ContextMenuStrip1, "全清")
+        Me.ToolStripMenuItem1 = Item(Of ToolStripSeparator)(ContextMenuStrip1) : Me.关闭ToolStripMenuItem = Item(Of ToolStripMenuItem)(ContextMenuStrip1, "关闭")
+        Me.SaveFileDialog1 = New SaveFileDialog
+    End Sub
 End Class

@@ -23,4 +23,8 @@ Partial Class FrmSHTJ
     Friend WithEvents tsbExit As System.Windows.Forms.ToolStripButton
     Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+
+    Private Sub InitializeComponent()
+        StatLayout(Me, "送货统计", Tools, tsbFind, ToolStripSeparator6, tsbPrint, tsbExcel, ToolStripSeparator9, tsbExit, dgvInfo, SaveFileDialog1)
+    End Sub
 End Class

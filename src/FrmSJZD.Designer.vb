@@ -33,4 +33,20 @@ Partial Class FrmSJZD
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+
+    Private Sub InitializeComponent()
+        Me.Text = "数据字典" : Me.Size = New Size(600, 460)
+        Me.Tools = Docked(Of ToolStrip)(Me, DockStyle.Top)
+        Me.tsbAdd = Item(Of ToolStripButton)(Tools, "添加") : Me.tsbDel = Item(Of ToolStripButton)(Tools, "删除") : Me.tsbSave = Item(Of ToolStripButton)(Tools, "保存")
+        Me.ToolStripSeparator1 = Item(Of ToolStripSeparator)(Tools) : Me.tsbPrint = Item(Of ToolStripButton)(Tools, "打印") : Me.tsbClose = Item(Of ToolStripButton)(Tools, "关闭")
+        Me.Panel2 = Docked(Of Panel)(Me, DockStyle.Top, "", 36)
+        Me.lblTitle = Put(Of Label)(Panel2, "名称", 10, 10, 40) : Me.txtZDMC = Put(Of TextBox)(Panel2, "", 55, 7, 200)
+        Me.SplitContainer1 = Docked(Of SplitContainer)(Me, DockStyle.Fill) : SplitContainer1.SplitterDistance = 160
+        Me.dgvLX = Grid(SplitContainer1.Panel1) : Me.dgvInfo = Grid(SplitContainer1.Panel2)
+        Me.dgvTemp = New DataGridView With {.Visible = False} : Me.Controls.Add(dgvTemp)
+        Me.ContextMenuStrip1 = New ContextMenuStrip : dgvInfo.ContextMenuStrip = ContextMenuStrip1
+        Me.添加ToolStripMenuItem = Item(Of ToolStripMenuItem)(ContextMenuStrip1, "添加") : Me.删除ToolStripMenuItem = Item(Of ToolStripMenuItem)(ContextMenuStrip1, "删除")
+        Me.保存ToolStripMenuItem = Item(Of ToolStripMenuItem)(ContextMenuStrip1, "保存") : Me.ToolStripMenuItem1 = Item(Of ToolStripSeparator)(ContextMenuStrip1)
+        Me.退出ToolStripMenuItem = Item(Of ToolStripMenuItem)(ContextMenuStrip1, "退出")
+    End Sub
 End Class

@@ -31,4 +31,17 @@ Partial Class FrmUser
     Friend WithEvents txtID As System.Windows.Forms.TextBox
     Friend WithEvents lblYHBM As System.Windows.Forms.Label
     Friend WithEvents btnReturn As System.Windows.Forms.Button
+
+    Private Sub InitializeComponent()
+        Me.Text = "用户管理" : Me.Size = New Size(620, 400)
+        Me.Panel1 = Docked(Of Panel)(Me, DockStyle.Top, "", 30) : Me.lblTitle = Put(Of Label)(Panel1, "用户管理", 10, 8, 200)
+        Me.GroupBox1 = Docked(Of GroupBox)(Me, DockStyle.Right, "用户信息") : GroupBox1.Width = 260
+        Row(GroupBox1, lblYHBM, "编码", txtID, 10, 25) : Row(GroupBox1, lblName, "姓名", txtName, 10, 55)
+        Row(GroupBox1, lblEnter, "登录名", txtEnter, 10, 85) : Row(GroupBox1, lblPass, "密码", txtPass, 10, 115)
+        txtPass.UseSystemPasswordChar = True
+        Me.btnNew = Put(Of Button)(GroupBox1, "新建", 20, 160, 70) : Me.btnEdit = Put(Of Button)(GroupBox1, "保存", 100, 160, 70)
+        Me.btnDel = Put(Of Button)(GroupBox1, "删除", 180, 160, 70) : Me.btnReturn = Put(Of Button)(GroupBox1, "撤销", 20, 195, 70)
+        Me.btnQuit = Put(Of Button)(GroupBox1, "退出", 100, 195, 70)
+        Me.dgvInfo = Grid(Me)
+    End Sub
 End Class

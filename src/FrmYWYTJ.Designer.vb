@@ -23,4 +23,8 @@ Partial Class FrmYWYTJ
     Friend WithEvents tsbExcel As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+
+    Private Sub InitializeComponent()
+        StatLayout(Me, "业务员统计", Tools, tsbFind, ToolStripSeparator6, tsbPrint, tsbExcel, ToolStripSeparator9, tsbExit, dgvInfo, SaveFileDialog1)
+    End Sub
 End Class

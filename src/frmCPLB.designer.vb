@@ -23,4 +23,16 @@ Partial Class FrmCPLB
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    Private Sub InitializeComponent()
+        Me.Text = "产品类别" : Me.Size = New Size(460, 420) : Me.ToolTip1 = New ToolTip
+        Me.Tools = Docked(Of ToolStrip)(Me, DockStyle.Top)
+        Me.tsbEdit = Item(Of ToolStripButton)(Tools, "修改") : Me.tsbSave = Item(Of ToolStripButton)(Tools, "保存")
+        Me.tsbDel = Item(Of ToolStripButton)(Tools, "删除") : Me.tsbClose = Item(Of ToolStripButton)(Tools, "关闭")
+        Me.StatusStrip1 = Docked(Of StatusStrip)(Me, DockStyle.Bottom)
+        Me.gbSet = Docked(Of GroupBox)(Me, DockStyle.Top, "类别设置") : gbSet.Height = 100
+        Row(gbSet, lblID, "编号", txtID, 10, 20) : Row(gbSet, lblName, "名称", txtName, 10, 50)
+        Me.btnSave = Put(Of Button)(gbSet, "保存", 230, 20, 70) : Me.btnClose = Put(Of Button)(gbSet, "关闭", 230, 50, 70)
+        Me.lblInfo = Put(Of Label)(gbSet, "填写编号和名称后保存；双击列表修改。", 10, 78, 400)
+        Me.GroupBox1 = Docked(Of GroupBox)(Me, DockStyle.Fill, "类别列表") : Me.dgvInfo = Grid(GroupBox1)
+    End Sub
 End Class

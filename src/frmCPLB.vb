@@ -24,4 +24,38 @@ Public Class FrmCPLB
     Private Sub txtName_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.Validated
         btnSave.Focus()
     End Sub
+
+    Private Sub FrmCPLB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        db = New Database
+        dv = db.GetView("SELECT 编号, 名称 FROM 产品类别 ORDER BY 编号")
+        dgvInfo.DataSource = dv
+    End Sub
+
+    Private Sub tsbEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEdit.Click
+        If dgvInfo.CurrentRow Is Nothing Then Return
+        isEdit = True
+        ShowRow(dgvInfo.CurrentRow.DataBoundItem, txtID, txtName)
+        currentID = txtID.Text
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click, tsbSave.Click
+        If txtID.Text.Trim() = "" OrElse txtName.Text.Trim() = "" Then
+            MsgBox("请填写类别编号和名称", MsgBoxStyle.Exclamation)
+            Return
+        End If
+        db.Save("产品类别", "编号", If(isEdit, currentID, txtID.Text), {"编号", "名称"}, Texts(txtID, txtName))
+        isEdit = False
+        ShowRow(Nothing, txtID, txtName)
+        FrmCPLB_Load(Nothing, Nothing)
+    End Sub
+
+    Private Sub tsbDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDel.Click
+        If dgvInfo.CurrentRow Is Nothing OrElse MsgBox("确定删除该类别吗？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) <> MsgBoxResult.Yes Then Return
+        db.Execute("DELETE FROM 产品类别 WHERE 编号=@p0", dgvInfo.CurrentRow.Cells(0).Value)
+        FrmCPLB_Load(Nothing, Nothing)
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Close()
+    End Sub
 End Class

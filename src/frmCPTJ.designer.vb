@@ -15,4 +15,7 @@ Partial Class FrmCPTJ
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    Private Sub InitializeComponent()
+        StatLayout(Me, "产品统计", Tools, tsbFind, ToolStripSeparator6, tsbPrint, tsbExcel, ToolStripSeparator9, tsbExit, dgvInfo, SaveFileDialog1)
+    End Sub
 End Class

@@ -76,9 +76,16 @@ Public Class FrmSHD
 
     Private Sub tscCP_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tscCP.SelectedIndexChanged
         If tscCP.SelectedIndex < 0 Then Return
+        Call Commit()
         Dim code = tscCP.Text.Split(" "c)(0)
         Dim empty = dtMX.Select("产品编码 IS NULL OR 产品编码=''")
         If empty.Length > 0 Then empty(0)("产品编码") = code Else dtMX.Rows.Add(code)
+    End Sub
+
+    ''' <summary>Ends the edit of the grid's current row, so that its values reach dtMX.</summary>
+    Private Sub Commit()
+        dgvMX.EndEdit()
+        BindingContext(dtMX).EndCurrentEdit()
     End Sub
 
     Private Sub ShowTotals()
@@ -87,7 +94,7 @@ Public Class FrmSHD
     End Sub
 
     Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click
-        dgvMX.EndEdit()
+        Call Commit()
         Dim lines = dtMX.Select("产品编码 <> ''")
         If cboKH.Text = "" OrElse lines.Length = 0 Then
             MsgBox("请选择客户并至少录入一行产品", MsgBoxStyle.Exclamation)

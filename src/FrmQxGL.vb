@@ -26,9 +26,9 @@ Public Class FrmQXGL
 
     Private Sub FrmQXGL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         db = New Database
+        Call RefreshlstMK()
         dv1 = db.GetView("SELECT 编码, 姓名, 登录名 FROM 用户 ORDER BY 编码")
         dgvInfo.DataSource = dv1
-        Call RefreshlstMK()
     End Sub
 
     ''' <summary>Lists the main menu's modules, none ticked; for the chosen user, unless loading, that drops the rights.</summary>

@@ -41,6 +41,8 @@ Public Class MainWindowTests
         Assert.Equal(3, kinds.Where(Function(k) k = "FrmSHD").Count())
         Assert.Equal("管理员", m.tslName.Text)
         Assert.Equal("未注册", m.tslReg.Text)
+        Answer(Sub() m.tsmSYBZ.PerformClick())
+        Assert.Single(Dialogs)
         m.tsmKZMB.PerformClick() : m.tsmGJL.PerformClick()
         Assert.False(m.TabControl1.Visible Or m.Tools.Visible)
         m.Close()

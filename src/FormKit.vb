@@ -83,7 +83,7 @@ Public Module FormKit
     ''' <summary>Shows the table's rows in a print preview, a page at a time.</summary>
     Public Sub PrintGrid(ByVal dt As DataTable, ByVal title As String)
         Dim doc As New Printing.PrintDocument, rowNo As Integer = -1
-        Dim fnt As New Font("WenQuanYi Micro Hei", 9)
+        Dim fnt = SystemFonts.DefaultFont
         AddHandler doc.BeginPrint, Sub() rowNo = -1
         AddHandler doc.PrintPage,
             Sub(s As Object, e As Printing.PrintPageEventArgs)

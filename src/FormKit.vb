@@ -69,16 +69,25 @@ Public Module FormKit
         Next
     End Sub
 
-    ''' <summary>Fills the combos with the data dictionary's entries of their types.</summary>
-    Public Sub FillDict(ByVal types() As String, ByVal ParamArray cbos() As ComboBox)
-        Dim db As New Database
-        For i As Integer = 0 To cbos.Length - 1
-            cbos(i).Items.Clear()
-            For Each r As DataRow In db.GetTable("SELECT 名称 FROM 数据字典 WHERE 类型=@p0 ORDER BY 名称", types(i)).Rows
-                cbos(i).Items.Add(r(0))
-            Next
+    ''' <summary>Fills a combo's items with the first column of the query's rows.</summary>
+    Public Sub FillItems(ByVal items As ComboBox.ObjectCollection, ByVal sql As String, ByVal ParamArray args() As Object)
+        items.Clear()
+        For Each r As DataRow In New Database().GetTable(sql, args).Rows
+            items.Add(r(0).ToString())
         Next
     End Sub
+
+    ''' <summary>Fills the combos with the data dictionary's entries of their types.</summary>
+    Public Sub FillDict(ByVal types() As String, ByVal ParamArray cbos() As ComboBox)
+        For i As Integer = 0 To cbos.Length - 1
+            FillItems(cbos(i).Items, "SELECT 名称 FROM 数据字典 WHERE 类型=@p0 ORDER BY 名称", types(i))
+        Next
+    End Sub
+
+    ''' <summary>The company's name from 公司信息, empty until it is set.</summary>
+    Public Function UnitName() As String
+        Return CStr(New Database().GetValue("SELECT 全称 FROM 公司信息") & "")
+    End Function
 
     ''' <summary>Shows the table's rows in a print preview, a page at a time.</summary>
     Public Sub PrintGrid(ByVal dt As DataTable, ByVal title As String)

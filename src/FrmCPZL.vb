@@ -16,10 +16,7 @@ Public Class FrmCPZL
 
     Private Sub FrmCPZL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         db = New Database
-        cboLB.Items.Clear()
-        For Each r As DataRow In db.GetTable("SELECT 名称 FROM 产品类别 ORDER BY 编号").Rows
-            cboLB.Items.Add(r(0))
-        Next
+        FillItems(cboLB.Items, "SELECT 名称 FROM 产品类别 ORDER BY 编号")
         FillDict({"单位", "颜色", "状态"}, cboDW, cboColor, cboZT)
         dgvLB.DataSource = db.GetView("SELECT '全部' 类别 UNION ALL SELECT 名称 FROM 产品类别")
         Call Loads()

@@ -44,7 +44,7 @@ Public Class FrmDYGS
             .ReportPath = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Report241_3.rdlc")
             .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("送货明细", lines))
             Dim ps As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
-            ps.Add(New Microsoft.Reporting.WinForms.ReportParameter("公司", CStr(db.GetValue("SELECT 全称 FROM 公司信息") & "")))
+            ps.Add(New Microsoft.Reporting.WinForms.ReportParameter("公司", UnitName()))
             For Each c In {"单号", "日期", "客户名称", "业务员", "送货车号", "合同号", "付款方式", "备注"}
                 ps.Add(New Microsoft.Reporting.WinForms.ReportParameter(c, head(c).ToString()))
             Next

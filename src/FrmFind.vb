@@ -65,9 +65,7 @@ Partial Public Class FrmFind
     End Sub
 
     Private Sub Fill(ByVal cbo As ComboBox, ByVal sql As String)
-        cbo.Items.Clear() : cbo.Text = ""
-        For Each r As DataRow In Database.GetTable(sql).Rows
-            cbo.Items.Add(r(0).ToString())
-        Next
+        FillItems(cbo.Items, sql)
+        cbo.Text = ""
     End Sub
 End Class

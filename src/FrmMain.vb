@@ -97,7 +97,7 @@ Public Class FrmMain
             If TypeOf k Is Control Then AddHandler DirectCast(k, Control).Click, AddressOf Menu_Click Else AddHandler DirectCast(k, ToolStripItem).Click, AddressOf Menu_Click
         Next
         tslName.Text = FrmLogin.strUserName
-        tslUnit.Text = CStr(db.GetValue("SELECT 全称 FROM 公司信息") & "")
+        tslUnit.Text = UnitName()
         tslTime.Text = Now.ToString()
         ' The operator's rights: a main-menu module not held is disabled with its toolbar and shortcut twins.
         Dim twins As New Dictionary(Of ToolStripMenuItem, Object()) From {{tsmMZSF, {tsbKSHD, tsbHDCX, btnSHD, btnHDCX}},

@@ -11,7 +11,7 @@ Public Class FrmReg
 
     Private Sub FrmReg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         db = New Database
-        txtDWMC.Text = CStr(db.GetValue("SELECT 全称 FROM 公司信息") & "")
+        txtDWMC.Text = UnitName()
         Dim hash = Security.Cryptography.MD5.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(Environment.MachineName))
         txtXLH.Text = BitConverter.ToString(hash, 0, 8).Replace("-", "")
     End Sub

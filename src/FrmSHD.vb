@@ -8,12 +8,8 @@ Public Class FrmSHD
 
     Private Sub FrmSHD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         db = New Database
-        For Each r As DataRow In db.GetTable("SELECT 名称 FROM 客户资料 ORDER BY 编号").Rows
-            cboKH.Items.Add(r(0))
-        Next
-        For Each r As DataRow In db.GetTable("SELECT 编码 || ' ' || 名称 FROM 产品资料 ORDER BY 编码").Rows
-            tscCP.Items.Add(r(0))
-        Next
+        FillItems(cboKH.Items, "SELECT 名称 FROM 客户资料 ORDER BY 编号")
+        FillItems(tscCP.Items, "SELECT 编码 || ' ' || 名称 FROM 产品资料 ORDER BY 编码")
         FillDict({"业务员", "车号", "付款方式"}, cboYWY, cboCH, cboFKFS)
         Call tsbNew_Click(Nothing, Nothing)
         ' Which header fields, columns and totals show (tabs 3 and 4 of FrmHDCS).

@@ -89,19 +89,20 @@ Public Module FormKit
         Return CStr(New Database().GetValue("SELECT 全称 FROM 公司信息") & "")
     End Function
 
-    ''' <summary>Shows the table's rows in a print preview, a page at a time.</summary>
+    ''' <summary>Shows the table's rows in a print preview, a page at a time, its columns spread over the page's width.</summary>
     Public Sub PrintGrid(ByVal dt As DataTable, ByVal title As String)
         Dim doc As New Printing.PrintDocument, rowNo As Integer = -1
         Dim fnt = SystemFonts.DefaultFont
+        doc.DefaultPageSettings.Margins = New Printing.Margins(40, 40, 60, 60)
         AddHandler doc.BeginPrint, Sub() rowNo = -1
         AddHandler doc.PrintPage,
             Sub(s As Object, e As Printing.PrintPageEventArgs)
-                Dim y As Single = e.MarginBounds.Top
+                Dim y As Single = e.MarginBounds.Top, w As Single = e.MarginBounds.Width / dt.Columns.Count
                 e.Graphics.DrawString(title, New Font(fnt.FontFamily, 14), Brushes.Black, e.MarginBounds.Left, y) : y += 30
                 Do While rowNo < dt.Rows.Count AndAlso y < e.MarginBounds.Bottom
                     For c As Integer = 0 To dt.Columns.Count - 1
                         Dim v = If(rowNo < 0, dt.Columns(c).ColumnName, dt.Rows(rowNo)(c))
-                        e.Graphics.DrawString(v.ToString(), fnt, Brushes.Black, e.MarginBounds.Left + c * 90, y)
+                        e.Graphics.DrawString(v.ToString(), fnt, Brushes.Black, New RectangleF(e.MarginBounds.Left + c * w, y, w, fnt.Height))
                     Next
                     rowNo += 1 : y += 20
                 Loop
@@ -133,17 +134,17 @@ Public Module FormKit
     ''' <summary>
     ''' Fills dgv with the delivery lines (d 送货单, m 送货明细, p 产品资料) that are not void,
     ''' grouped as asked, with a total row. With ask it first takes the condition from FrmFind
-    ''' (False when that is cancelled); from then on the form keeps to that condition.
+    ''' (False when that is cancelled); from then on the form keeps to that condition, in its Tag with its title.
     ''' </summary>
     Public Function ShowStat(ByVal f As Form, ByVal dgv As DataGridView, ByVal fields As String, ByVal group As String, ByVal ask As Boolean) As Boolean
         If ask Then
             Call New FrmFind().ShowDialog()
             If Not FrmFind.blnOK Then Return False
-            f.Tag = f.Text.Split(" "c)(0)
-            f.Text = f.Tag & " " & FrmFind.strDate
+            f.Tag = {f.Text.Split(" "c)(0), FrmFind.strFind, FrmFind.objArgs}
+            f.Text = f.Tag(0) & " " & FrmFind.strDate
         End If
         Dim cond As String = "", args() As Object = {}
-        If f.Tag IsNot Nothing Then cond = FrmFind.strFind : args = FrmFind.objArgs
+        If f.Tag IsNot Nothing Then cond = f.Tag(1) : args = f.Tag(2)
         Dim dt = New Database().GetTable("SELECT " & fields & " FROM 送货单 d JOIN 送货明细 m ON m.单号=d.单号 LEFT JOIN 产品资料 p ON p.编码=m.产品编码 WHERE d.作废<>'是'" & cond & group, args)
         Dim total = dt.NewRow()
         total(0) = "合计"

@@ -20,7 +20,7 @@
         Me.LabelCopyright = New Label With {.Dock = DockStyle.Fill} : Me.LabelCompanyName = New Label With {.Dock = DockStyle.Fill}
         Me.TextBoxDescription = New TextBox With {.Dock = DockStyle.Fill, .Multiline = True, .ReadOnly = True}
         Me.OKButton = New Button With {.Text = "确定", .Anchor = AnchorStyles.Right}
-        TableLayoutPanel.ColumnCount = 2 : TableLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 33))
+        TableLayoutPanel.ColumnCount = 2 : TableLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 33)) : TableLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 67))
         TableLayoutPanel.Controls.Add(LogoPictureBox, 0, 0) : TableLayoutPanel.SetRowSpan(LogoPictureBox, 6)
         For Each c As Control In {LabelProductName, LabelVersion, LabelCopyright, LabelCompanyName, TextBoxDescription, OKButton}
             TableLayoutPanel.Controls.Add(c, 1, TableLayoutPanel.Controls.Count - 1)

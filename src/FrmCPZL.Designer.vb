@@ -87,6 +87,6 @@ Partial Class FrmCPZL
         Row(grb, lblGG, "规格", txtGG, 10, 80) : Row(grb, lblCD, "产地", txtCD, 210, 80) : Row(grb, lblSJ, "售价", txtSJ, 410, 80)
         Row(grb, lblCLJ, "进价", txtJJ, 10, 110) : Row(grb, Label1, "颜色", cboColor, 210, 110) : Row(grb, Label2, "单重", txtDZ, 410, 110)
         Row(grb, Label3, "备注", txtBZ, 10, 140) : Row(grb, Label4, "状态", cboZT, 210, 140)
-        Me.btnSave = Put(Of Button)(grb, "保存", 430, 140, 70) : Me.btnClose = Put(Of Button)(grb, "关闭", 510, 140, 70)
+        Me.btnSave = Put(Of Button)(grb, "保存", 430, 140, 70) : Me.btnClose = Put(Of Button)(Panel1, "关闭", 510, 140, 70)
     End Sub
 End Class

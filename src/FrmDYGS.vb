@@ -23,14 +23,19 @@ Public Class FrmDYGS
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        db.Execute("INSERT OR REPLACE INTO 参数(名称, 值) VALUES('chkNext', @p0)", chkNext.Checked.ToString())
+        db.Execute("INSERT OR REPLACE INTO 参数(名称, 值) VALUES('chkZDGS_5', @p0)", chkNext.Checked.ToString())
         Close()
         PrintNote(strDH)
     End Sub
 
-    ''' <summary>Prints the note, asking for the format unless chkNext said not to.</summary>
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel1.LinkClicked
+        Call New FrmHDCS().ShowDialog()
+        chkNext.Checked = CBool(FrmHDCS.GetParam("chkZDGS_5", "False"))
+    End Sub
+
+    ''' <summary>Prints the note, asking for the format unless 固定打印格式 (chkZDGS_5, ticked as chkNext) is set.</summary>
     Public Shared Sub Print(ByVal dh As String)
-        If CBool(FrmHDCS.GetParam("chkNext", "False")) Then PrintNote(dh) Else Call New FrmDYGS With {.strDH = dh}.ShowDialog()
+        If CBool(FrmHDCS.GetParam("chkZDGS_5", "False")) Then PrintNote(dh) Else Call New FrmDYGS With {.strDH = dh}.ShowDialog()
     End Sub
 
     ''' <summary>Shows the note with its company header and lines in FrmPrint241_3.</summary>

@@ -80,7 +80,7 @@ Partial Class FrmKHZL
         Me.Panel1 = Docked(Of Panel)(Me, DockStyle.Top, "", 30) : Me.lblTitle = Put(Of Label)(Panel1, "客户资料", 10, 8, 200)
         Me.dgvInfo = Grid(Me, DockStyle.Left) : dgvInfo.Width = 360 : Me.Splitter1 = Docked(Of Splitter)(Me, DockStyle.Left)
         Me.Panel2 = Docked(Of Panel)(Me, DockStyle.Fill) : Me.pnlSave = Docked(Of Panel)(Panel2, DockStyle.Bottom, "", 40)
-        Me.btnSave = Put(Of Button)(pnlSave, "保存", 300, 8, 80) : Me.btnCancel = Put(Of Button)(pnlSave, "退出", 400, 8, 80)
+        Me.btnSave = Put(Of Button)(pnlSave, "保存", 300, 8, 80) : Me.btnCancel = Put(Of Button)(Me, "退出", 763, ClientSize.Height - 32, 80) : btnCancel.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
         Me.tabXX = Docked(Of TabControl)(Panel2, DockStyle.Fill)
         Me.TabPage1 = New TabPage("基本信息") : Me.TabPage2 = New TabPage("其他信息") : tabXX.TabPages.AddRange({TabPage1, TabPage2})
         Me.grpKH = Docked(Of GroupBox)(TabPage1, DockStyle.Fill)

@@ -31,7 +31,7 @@ Public Class FrmNDHZ
 
     ''' <summary>One row per customer, product or salesperson (tsbLB) and year, a column per month.</summary>
     Private Function Sums(ByVal ask As Boolean) As Boolean
-        Dim months = String.Join(", ", Enumerable.Range(1, 12).Select(Function(i) "SUM(CASE WHEN substr(d.日期, 6, 2)='" & i.ToString("00") & "' THEN m.金额 ELSE 0 END) [" & i & "月]"))
+        Dim months = String.Join(", ", Enumerable.Range(1, 12).Select(Function(i) "SUM(CASE WHEN substr(d.日期, 6, 2)='" & i.ToString("00") & "' THEN m.金额 ELSE 0.0 END) [" & i & "月]"))
         Dim key = {"d.客户名称", "m.产品名称", "d.业务员"}(Math.Max(tsbLB.SelectedIndex, 0))
         Return ShowStat(Me, dgvInfo, "IFNULL(" & key & ", '') 名称, substr(d.日期, 1, 4) 年份, " & months & ", SUM(m.金额) 合计", " GROUP BY 1, 2 ORDER BY 2, 1", ask)
     End Function

@@ -12,23 +12,15 @@ Public Class FrmSHD
         FillItems(tscCP.Items, "SELECT 编码 || ' ' || 名称 FROM 产品资料 ORDER BY 编码")
         FillDict({"业务员", "车号", "付款方式"}, cboYWY, cboCH, cboFKFS)
         Call tsbNew_Click(Nothing, Nothing)
-        ' Which header fields, columns and totals show (tabs 3 and 4 of FrmHDCS).
+        ' Which header fields and totals show (tabs 3 and 4 of FrmHDCS).
         Dim heads As Control() = {lblHTH, txtHTH, lblCH, cboCH, lblYWY, cboYWY, lblFKFS, cboFKFS}, chks = {"chkHTH_3", "chkCH_3", "chkYWY_3", "chkFKFS_3"}
         For i As Integer = 0 To heads.Length - 1
             heads(i).Visible = CBool(FrmHDCS.GetParam(chks(i \ 2), "True"))
         Next
-        Dim cols = {"产品编码", "规格", "单位", "数量", "单价", "金额", "备注"}
-        chks = {"chkCPBH_3", "chkGG_3", "chkDW_3", "chkSL_3", "chkDJ_3", "chkJE_3", "chkBZ_3"}
-        For i As Integer = 0 To cols.Length - 1
-            dgvMX.Columns(cols(i)).Visible = CBool(FrmHDCS.GetParam(chks(i), "True"))
-        Next
-        Dim fmt = "N" & FrmHDCS.GetParam("nudXS_2", "2")
-        dgvMX.Columns("单价").DefaultCellStyle.Format = fmt : dgvMX.Columns("金额").DefaultCellStyle.Format = fmt
-        dgvMX.Columns("金额").ReadOnly = True
         lblSL.Visible = CBool(FrmHDCS.GetParam("chkSLHJ_4", "True")) : lblJE.Visible = CBool(FrmHDCS.GetParam("chkJEHJ_4", "True"))
     End Sub
 
-    ''' <summary>A new note with the defaults of FrmHDCS's tab 2.</summary>
+    ''' <summary>A new note with the defaults of FrmHDCS's tab 2, its grid's columns as tab 3 says.</summary>
     Private Sub tsbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbNew.Click
         dtMX = New DataTable
         For Each c In {"产品编码", "产品名称", "规格", "单位"}
@@ -45,6 +37,14 @@ Public Class FrmSHD
         AddHandler dtMX.ColumnChanged, AddressOf dtMX_ColumnChanged
         AddHandler dtMX.RowChanged, Sub() ShowTotals()
         dgvMX.DataSource = dtMX
+        Dim cols = {"产品编码", "规格", "单位", "数量", "单价", "金额", "备注"}
+        Dim chks = {"chkCPBH_3", "chkGG_3", "chkDW_3", "chkSL_3", "chkDJ_3", "chkJE_3", "chkBZ_3"}
+        For i As Integer = 0 To cols.Length - 1
+            dgvMX.Columns(cols(i)).Visible = CBool(FrmHDCS.GetParam(chks(i), "True"))
+        Next
+        Dim fmt = "N" & FrmHDCS.GetParam("nudXS_2", "2")
+        dgvMX.Columns("单价").DefaultCellStyle.Format = fmt : dgvMX.Columns("金额").DefaultCellStyle.Format = fmt
+        dgvMX.Columns("金额").ReadOnly = True
         txtDH.Text = NewNumber() : blnSaved = False
         dtpRQ.Value = Today.AddDays(Val(FrmHDCS.GetParam("nudRQ_2", "0")))
         cboKH.SelectedIndex = -1 : txtBZ.Clear()

@@ -29,12 +29,16 @@ Public Class DeliveryNoteTests
         Answer(Sub() f.tsbSave.PerformClick())
         Dim dh = f.txtDH.Text
         Assert.Equal("甲|管理员|30.0", Scalar("SELECT 客户名称 || '|' || 制单人 || '|' || SUM(金额) FROM 送货单 d JOIN 送货明细 m USING(单号) WHERE 单号=@p0", dh))
-        Answer(Sub() f.tsbPrint.PerformClick(), answer:=Sub(d) DirectCast(d, FrmDYGS).btnOK.PerformClick())
+        Answer(Sub() f.tsbPrint.PerformClick(), answer:=Sub(d)
+                                                            DirectCast(d, FrmDYGS).chkNext.Checked = True : DirectCast(d, FrmDYGS).btnOK.PerformClick()
+                                                        End Sub)
         Dim report = Application.OpenForms.OfType(Of FrmPrint241_3)().Last().ReportViewer1.Text
         Assert.Contains("启新公司", report) : Assert.Contains(dh, report) : Assert.Contains("灯泡", report)
+        Assert.True(Open(Of FrmHDCS)().chkZDGS_5.Checked)
         f.tsbNew.PerformClick() : f.cboKH.SelectedItem = "乙" : f.dgvMX(0, 0).Value = "P2"
         Answer(Sub() f.tsbSave.PerformClick())
         Assert.NotEqual(dh, f.txtDH.Text)
+        Assert.False(f.dgvMX.Columns("规格").Visible)
         Assert.Equal("2", Scalar("SELECT COUNT(*) FROM 送货单 WHERE 单号 LIKE 'SH2%'"))
     End Sub
 End Class

@@ -9,9 +9,10 @@ Public Class MasterDataTests
         Next
         Answer(Sub() f.btnSave.PerformClick())
         Assert.Single(Dialogs)
+        db.Execute("INSERT INTO 产品资料(编码, 类别) VALUES('P1', '五金')")
         f.dgvInfo.CurrentCell = f.dgvInfo(0, 0) : f.tsbEdit.PerformClick()
         f.txtName.Text = "五金件" : f.tsbSave.PerformClick()
-        Assert.Equal("五金件", Scalar("SELECT 名称 FROM 产品类别 WHERE 编号='01'"))
+        Assert.Equal("五金件|五金件", Scalar("SELECT 名称 || '|' || (SELECT 类别 FROM 产品资料) FROM 产品类别 WHERE 编号='01'"))
         Answer(Sub() f.tsbDel.PerformClick(), DialogResult.Yes)
         Assert.Equal("电器", Scalar("SELECT group_concat(名称) FROM 产品类别"))
     End Sub

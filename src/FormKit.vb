@@ -84,6 +84,12 @@ Public Module FormKit
         Next
     End Sub
 
+    ''' <summary>True, after a message, when a row of the table other than oldKey's already holds value as its keyColumn.</summary>
+    Public Function Taken(ByVal table As String, ByVal keyColumn As String, ByVal value As String, ByVal oldKey As String) As Boolean
+        Taken = value <> oldKey AndAlso CInt(New Database().GetValue("SELECT COUNT(*) FROM " & table & " WHERE " & keyColumn & "=@p0", value)) > 0
+        If Taken Then MsgBox(keyColumn & " " & value & " 已存在", MsgBoxStyle.Exclamation)
+    End Function
+
     ''' <summary>The company's name from 公司信息, empty until it is set.</summary>
     Public Function UnitName() As String
         Return CStr(New Database().GetValue("SELECT 全称 FROM 公司信息") & "")

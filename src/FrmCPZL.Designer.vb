@@ -73,7 +73,7 @@ Partial Class FrmCPZL
         Me.Tools = Docked(Of ToolStrip)(Me, DockStyle.Top)
         Me.tsbAdd = Item(Of ToolStripButton)(Tools, "新增") : Me.tsbEdit = Item(Of ToolStripButton)(Tools, "修改") : Me.tsbDel = Item(Of ToolStripButton)(Tools, "删除")
         Me.ToolStripSeparator1 = Item(Of ToolStripSeparator)(Tools) : Me.tslPY = Item(Of ToolStripLabel)(Tools, "编码/名称/拼音")
-        Me.tsbPY = Item(Of ToolStripTextBox)(Tools) : Me.tsbFind = Item(Of ToolStripButton)(Tools, "查找")
+        Me.tsbPY = Item(Of ToolStripTextBox)(Tools) : tsbPY.Control.MinimumSize = New Size(120, 0) : Me.tsbFind = Item(Of ToolStripButton)(Tools, "查找")
         Me.ToolStripSeparator2 = Item(Of ToolStripSeparator)(Tools) : Me.tsbSX = Item(Of ToolStripButton)(Tools, "刷新")
         Me.tsbPrint = Item(Of ToolStripButton)(Tools, "打印") : Me.tsbExcel = Item(Of ToolStripButton)(Tools, "导出Excel")
         Me.ToolStripSeparator3 = Item(Of ToolStripSeparator)(Tools) : Me.tsbQuit = Item(Of ToolStripButton)(Tools, "退出")

@@ -59,7 +59,7 @@ Public Class FrmCPZL
     ''' <summary>Keeps the products of the chosen category whose code, name or 拼音 hold what tsbPY holds.</summary>
     Private Sub Filter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvLB.SelectionChanged, tsbPY.TextChanged, tsbFind.Click
         If dv Is Nothing Then Return
-        Dim s = tsbPY.Text.Replace("'", "''")
+        Dim s = System.Text.RegularExpressions.Regex.Replace(tsbPY.Text.Replace("'", "''"), "[\[\]*%]", "[$0]")
         theSql = "(编码 LIKE '%" & s & "%' OR 名称 LIKE '%" & s & "%' OR 拼音 LIKE '%" & s & "%')"
         If dgvLB.CurrentRow IsNot Nothing AndAlso dgvLB.CurrentRow.Index > 0 Then theSql &= " AND 类别='" & dgvLB.CurrentRow.Cells(0).Value.ToString().Replace("'", "''") & "'"
         dv.RowFilter = theSql
@@ -92,6 +92,7 @@ Public Class FrmCPZL
             Return
         End If
         ErrorProvider1.SetError(txtName, "")
+        If Taken("产品资料", "编码", txtBM.Text, If(blnAdd, Nothing, strOldID)) Then Return
         Dim vals = Texts(Fields)
         vals(8) = Val(txtSJ.Text) : vals(9) = Val(txtJJ.Text) : vals(11) = Val(txtDZ.Text)
         db.Save("产品资料", "编码", If(blnAdd, txtBM.Text, strOldID), {"编码", "类别", "条形码", "名称", "拼音", "单位", "规格", "产地", "售价", "进价", "颜色", "单重", "备注", "状态"}, vals)
@@ -100,7 +101,7 @@ Public Class FrmCPZL
 
     Private Sub tsbDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDel.Click
         If dgvInfo.CurrentRow Is Nothing OrElse MsgBox("确定删除该产品吗？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) <> MsgBoxResult.Yes Then Return
-        db.Execute("DELETE FROM 产品资料 WHERE 编码=@p0", txtBM.Text)
+        db.Execute("DELETE FROM 产品资料 WHERE 编码=@p0", dgvInfo.CurrentRow.Cells("编码").Value)
         Call Loads()
     End Sub
 

@@ -41,6 +41,7 @@ Public Class FrmKHZL
             MsgBox("客户名称不能为空", MsgBoxStyle.Exclamation)
             Return
         End If
+        If Taken("客户资料", "名称", txtName.Text, If(isAdd, Nothing, _kh)) Then Return
         _dbHelper.Save("客户资料", "名称", If(isAdd, txtName.Text, _kh), {"编号", "名称", "拼音", "简称", "地区", "邮编", "电话", "地址", "类型", "传真", "车号", "付款方式", "业务员", "手机", "联系人", "停用", "备注", "英文名称", "主营", "银行账号", "开户行", "税号", "邮箱", "职务"}, Texts(Fields))
         Call FrmKHZL_Load(Nothing, Nothing)
     End Sub
@@ -75,7 +76,7 @@ Public Class FrmKHZL
 
     Private Sub tsbDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDel.Click
         If dgvInfo.CurrentRow Is Nothing OrElse MsgBox("确定删除该客户吗？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) <> MsgBoxResult.Yes Then Return
-        _dbHelper.Execute("DELETE FROM 客户资料 WHERE 名称=@p0", txtName.Text)
+        _dbHelper.Execute("DELETE FROM 客户资料 WHERE 名称=@p0", dgvInfo.CurrentRow.Cells("名称").Value)
         Call FrmKHZL_Load(Nothing, Nothing)
     End Sub
 

@@ -91,7 +91,7 @@ Public Class FrmSHD
 
     Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click
         Call Commit()
-        Dim lines = dtMX.Select("产品编码 <> ''")
+        Dim lines = dtMX.Select("产品编码 <> '' OR 产品名称 <> ''")
         If cboKH.Text = "" OrElse lines.Length = 0 Then
             MsgBox("请选择客户并至少录入一行产品", MsgBoxStyle.Exclamation)
             Return

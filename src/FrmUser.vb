@@ -34,9 +34,10 @@ Public Class FrmUser
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If txtID.Text.Trim() = "" OrElse txtEnter.Text.Trim() = "" Then
             MsgBox("编码和登录名不能为空", MsgBoxStyle.Exclamation)
-        ElseIf CInt(db.GetValue("SELECT COUNT(*) FROM 用户 WHERE 登录名=@p0 AND 编码<>@p1", txtEnter.Text, If(strID, ""))) > 0 Then
-            MsgBox("登录名已存在", MsgBoxStyle.Exclamation)
+        ElseIf CInt(db.GetValue("SELECT COUNT(*) FROM 用户 WHERE (登录名=@p0 OR 编码=@p2) AND 编码<>@p1", txtEnter.Text, If(strID, ""), txtID.Text)) > 0 Then
+            MsgBox("编码或登录名已存在", MsgBoxStyle.Exclamation)
         Else
+            If strID IsNot Nothing Then db.Execute("UPDATE 权限 SET 用户编码=@p0 WHERE 用户编码=@p1", txtID.Text, strID)
             db.Save("用户", "编码", If(strID, txtID.Text), {"编码", "姓名", "登录名", "密码"}, Texts(txtID, txtName, txtEnter, txtPass))
             FrmUser_Load(Nothing, Nothing)
         End If

@@ -43,6 +43,7 @@ Public Class FrmCPLB
             MsgBox("请填写类别编号和名称", MsgBoxStyle.Exclamation)
             Return
         End If
+        If Taken("产品类别", "编号", txtID.Text, If(isEdit, currentID, Nothing)) Then Return
         If isEdit Then db.Execute("UPDATE 产品资料 SET 类别=@p1 WHERE 类别=(SELECT 名称 FROM 产品类别 WHERE 编号=@p0)", currentID, txtName.Text)
         db.Save("产品类别", "编号", If(isEdit, currentID, txtID.Text), {"编号", "名称"}, Texts(txtID, txtName))
         isEdit = False

@@ -24,11 +24,12 @@ Public Class DeliveryNoteTests
         f.cboKH.SelectedItem = "甲"
         f.dgvMX(0, 0).Value = "P1" : f.dgvMX("数量", 0).Value = 2
         f.tscCP.SelectedIndex = 2 : f.dgvMX("数量", 1).Value = 4 : f.dgvMX.CurrentCell = f.dgvMX(0, 0)
+        DirectCast(f.dgvMX.DataSource, DataTable).Rows.Add(Nothing, "赠品", Nothing, Nothing, 1, 5)
         Assert.Equal("螺丝|灯泡|10", f.dgvMX(1, 0).Value & "|" & f.dgvMX(1, 1).Value & "|" & f.dgvMX("金额", 1).Value)
-        Assert.Equal("金额合计: 30.00", f.lblJE.Text)
+        Assert.Equal("金额合计: 35.00", f.lblJE.Text)
         Answer(Sub() f.tsbSave.PerformClick())
         Dim dh = f.txtDH.Text
-        Assert.Equal("甲|管理员|30.0", Scalar("SELECT 客户名称 || '|' || 制单人 || '|' || SUM(金额) FROM 送货单 d JOIN 送货明细 m USING(单号) WHERE 单号=@p0", dh))
+        Assert.Equal("甲|管理员|35.0", Scalar("SELECT 客户名称 || '|' || 制单人 || '|' || SUM(金额) FROM 送货单 d JOIN 送货明细 m USING(单号) WHERE 单号=@p0", dh))
         Answer(Sub() f.tsbPrint.PerformClick(), answer:=Sub(d)
                                                             DirectCast(d, FrmDYGS).chkNext.Checked = True : DirectCast(d, FrmDYGS).btnOK.PerformClick()
                                                         End Sub)

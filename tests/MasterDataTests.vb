@@ -8,7 +8,9 @@ Public Class MasterDataTests
             f.txtID.Text = c(0) : f.txtName.Text = c(1) : f.btnSave.PerformClick()
         Next
         Answer(Sub() f.btnSave.PerformClick())
-        Assert.Single(Dialogs)
+        f.txtID.Text = "02" : f.txtName.Text = "工具"
+        Answer(Sub() f.btnSave.PerformClick())
+        Assert.Equal(2, Dialogs.Count)
         db.Execute("INSERT INTO 产品资料(编码, 类别) VALUES('P1', '五金')")
         f.dgvInfo.CurrentCell = f.dgvInfo(0, 0) : f.tsbEdit.PerformClick()
         f.txtName.Text = "五金件" : f.tsbSave.PerformClick()
@@ -33,12 +35,16 @@ Public Class MasterDataTests
             f.txtName.Text = p(0) : f.txtPY.Text = p(1) : f.cboLB.Text = p(2) : f.txtSJ.Text = "2.5" : f.btnSave.PerformClick()
         Next
         Assert.Equal("0002", Scalar("SELECT 编码 FROM 产品资料 WHERE 名称='灯泡'"))
+        f.tsbPY.Text = "[M6*]"
+        Assert.True(f.tsbPY.Width > 0 And f.dgvInfo.Rows.Count = 0)
         f.tsbPY.Text = "LS"
         Assert.Equal("螺丝", f.dgvInfo(3, 0).Value)
         Assert.Single(f.dgvInfo.Rows)
         f.tsbPY.Text = "" : f.dgvLB.CurrentCell = f.dgvLB(0, 2)
         f.dgvInfo.CurrentCell = f.dgvInfo(0, 0)
         Assert.Equal("灯泡", f.txtName.Text)
+        f.tsbEdit.PerformClick() : f.txtBM.Text = "0001"
+        Answer(Sub() f.btnSave.PerformClick())
         Answer(Sub() f.tsbDel.PerformClick(), DialogResult.Yes)
         Assert.Equal("螺丝", Scalar("SELECT group_concat(名称) FROM 产品资料"))
         f.dgvLB.CurrentCell = f.dgvLB(0, 0)
@@ -56,7 +62,10 @@ Public Class MasterDataTests
         Assert.Single(Dialogs)
         f.txtBM.Text = "K01" : f.txtName.Text = "甲" : f.cboYWY.Text = "张" : f.btnSave.PerformClick()
         f.tsbEdit.PerformClick() : f.txtTel.Text = "123" : f.btnSave.PerformClick()
+        f.tsbAdd.PerformClick() : f.txtName.Text = "甲"
+        Answer(Sub() f.btnSave.PerformClick())
         Assert.Equal("K01|张|123", Scalar("SELECT 编号 || '|' || 业务员 || '|' || 电话 FROM 客户资料 WHERE 名称='甲'"))
+        f.txtName.Text = "乙"
         Answer(Sub() f.tsbDel.PerformClick(), DialogResult.Yes)
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM 客户资料"))
     End Sub

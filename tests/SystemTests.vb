@@ -9,8 +9,13 @@ Public Class SystemTests
         Answer(Sub() f.btnDel.PerformClick())
         f.btnNew.PerformClick() : f.txtID.Text = "002" : f.txtEnter.Text = "admin"
         Answer(Sub() f.btnEdit.PerformClick())
-        Assert.Equal(2, Dialogs.Count)
-        f.txtEnter.Text = "wang" : f.btnEdit.PerformClick()
+        f.txtID.Text = "001" : f.txtEnter.Text = "wang"
+        Answer(Sub() f.btnEdit.PerformClick())
+        Assert.Equal(3, Dialogs.Count)
+        f.txtID.Text = "002" : f.btnEdit.PerformClick()
+        db.Execute("INSERT INTO 权限 VALUES('002', '基础资料')")
+        f.dgvInfo.CurrentCell = f.dgvInfo(0, 1) : f.txtID.Text = "003" : f.btnEdit.PerformClick()
+        Assert.Equal("003", Scalar("SELECT group_concat(用户编码) FROM 权限 WHERE 用户编码<>'001'"))
         f.dgvInfo.CurrentCell = f.dgvInfo(0, 1)
         Answer(Sub() f.btnDel.PerformClick(), DialogResult.Yes)
         Assert.Equal("admin", Scalar("SELECT group_concat(登录名) FROM 用户"))

@@ -28,14 +28,14 @@ Public Class FrmCPZL
         Call dgvInfo_SelectionChanged(Nothing, Nothing)
     End Sub
 
-    Private Sub ManTopWindow_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbSX.Click
+    Private Sub tsbSX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbSX.Click
         Call Loads()
     End Sub
 
     Private Sub tslPY_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tslPY.Click
         ' A new ID is generated only while adding; editing keeps the record's existing ID.
         If blnAdd Then
-            Call NewCustomerID()
+            Call NewProductID()
         End If
     End Sub
 
@@ -70,7 +70,7 @@ Public Class FrmCPZL
     End Sub
 
     ''' <summary>The next free numeric product code.</summary>
-    Private Sub NewCustomerID()
+    Private Sub NewProductID()
         txtBM.Text = CInt(db.GetValue("SELECT IFNULL(MAX(CAST(编码 AS INTEGER)), 0) + 1 FROM 产品资料")).ToString("0000")
     End Sub
 

@@ -2,10 +2,7 @@ Public Class FrmDZD
     Dim db As Database
     Dim dv As DataView
 
-    ''' <summary>
-    ''' Wired to tsbExit through Handles, despite the method name.
-    ''' </summary>
-    Private Sub tsbQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExit.Click
+    Private Sub tsbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExit.Click
         Me.Close()
     End Sub
 

@@ -22,7 +22,7 @@ Partial Public Class FrmFind
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         ' The load handler must tolerate Nothing for sender and e.
-        FrmInstant_Load(Nothing, Nothing)
+        FrmFind_Load(Nothing, Nothing)
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
@@ -52,7 +52,7 @@ Partial Public Class FrmFind
         args.Add(value.Trim())
     End Sub
 
-    Private Sub FrmInstant_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmFind_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Database = New Database
         blnOK = False
         Fill(cboKHBH, "SELECT 编号 FROM 客户资料 ORDER BY 编号") : Fill(cboKHMC, "SELECT 名称 FROM 客户资料 ORDER BY 编号")

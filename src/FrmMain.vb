@@ -37,13 +37,13 @@ Public Class FrmMain
         Me.Close()
     End Sub
 
-    Private Sub tsbKSSH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbKSHD.Click
+    Private Sub tsbKSHD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbKSHD.Click
         ' Passes Nothing for sender and e, so the menu handler must not read either argument; the
         ' other forwarding handlers below rely on the same rule.
         Call tsmKSHD_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub tsbHZXX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbHDCX.Click
+    Private Sub tsbHDCX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbHDCX.Click
         Call tsmSHCX_Click(Nothing, Nothing)
     End Sub
 
@@ -62,7 +62,7 @@ Public Class FrmMain
     Private Sub tsbMadPrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub btnKSSH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSHD.Click
+    Private Sub btnSHD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSHD.Click
         Call tsmKSHD_Click(Nothing, Nothing)
     End Sub
 
@@ -70,7 +70,7 @@ Public Class FrmMain
         Call tsmZFPJCX_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub btnHZXX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHDCX.Click
+    Private Sub btnHDCX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHDCX.Click
         Call tsmSHCX_Click(Nothing, Nothing)
     End Sub
 

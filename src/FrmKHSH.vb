@@ -2,7 +2,7 @@ Imports _启新_送货单管理系统.DBHelper
 
 
 ''' <summary>
-''' 客户审核
+''' 客户统计
 ''' </summary>
 ''' <remarks></remarks>
 Public Class FrmKHSH

@@ -2,7 +2,7 @@ Imports _启新_送货单管理系统.DBHelper
 
 
 ''' <summary>
-''' 列表统计
+''' 类别统计
 ''' </summary>
 ''' <remarks></remarks>
 Public Class FrmLBTJ

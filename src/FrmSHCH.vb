@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class FrmSHCH
-    '文件名:送货单维护
-    '作用：对送货单进行维护
+    '文件名:车号统计
+    '作用：按送货车号统计送货单
     '附属文件：无
     Private db As Database
     Private dv As DataView

@@ -57,7 +57,7 @@ Public Class FrmSHD
     Private Function NewNumber() As String
         Dim prefix = "SH" & Today.ToString("yyyyMMdd")
         Dim last = db.GetValue("SELECT MAX(单号) FROM 送货单 WHERE 单号 LIKE @p0", prefix & "%")
-        Return prefix & (If(IsDBNull(last), 0, CInt(Mid(last.ToString(), 11))) + 1).ToString("000")
+        Return prefix & (If(IsDBNull(last), 0, CInt(Mid(last.ToString(), prefix.Length + 1))) + 1).ToString("000")
     End Function
 
     ''' <summary>A product code typed into a line brings its name, 规格, 单位 and 单价 from 产品资料.</summary>
